@@ -1,0 +1,18 @@
+Partial Public Class TrafficLightForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The Handles clause, not the method name, ties this to the form's Load event.
+    ''' </summary>
+    Private Sub Form3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    ''' <summary>
+    ''' Handles binds this to L1's Click event, so L1 must stay a WithEvents field of this class or
+    ''' the Handles clause no longer compiles.
+    ''' </summary>
+    Private Sub Label1_EQ_Click(sender As System.Object, e As System.EventArgs) Handles L1.Click
+
+    End Sub
+End Class
