@@ -9,10 +9,10 @@ Partial Public Class TrafficLightForm
     End Sub
 
     ''' <summary>
-    ''' Handles binds this to L1's Click event, so L1 must stay a WithEvents field of this class or
-    ''' the Handles clause no longer compiles.
+    ''' Handles binds this to the EQ value label's Click event, so ValueLabel1 must stay a
+    ''' WithEvents field of this class or the Handles clause no longer compiles.
     ''' </summary>
-    Private Sub Label1_EQ_Click(sender As System.Object, e As System.EventArgs) Handles L1.Click
+    Private Sub Label1_EQ_Click(sender As System.Object, e As System.EventArgs) Handles ValueLabel1.Click
 
     End Sub
 End Class
