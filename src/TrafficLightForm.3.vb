@@ -4,10 +4,14 @@ Partial Public Class TrafficLightForm
     ''' <summary>
     ''' Reads the 76 answers from Form2's boxes 1 to 76, groups them into 29 scale scores, each the
     ''' plain mean of its items, writes each score to ValueLabel1 to ValueLabel29 and shows one
-    ''' light per scale. Lights are only ever shown here, never hidden, so clicking again after the
-    ''' answers change can leave two lights of one scale visible.
+    ''' light per scale. The earlier result's lights are hidden first, so clicking again after the
+    ''' answers change leaves one light of each scale visible.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        For Each light In ShapeContainer1.Shapes
+            light.Visible = False
+        Next
 
         ' Val reads only a leading number, so an empty or non-numeric box counts as 0 and falls in
         ' the low band.

@@ -100,6 +100,15 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub CalcularAgainHidesTheEarlierLights()
+        Answer("1")
+        Dim results = Calculate()
+        Answer("5")
+        results.Button1.PerformClick()
+        AssertEveryScale(results, "5", True)
+    End Sub
+
+    <Fact>
     Public Sub EmptyFirstBoxCountsAsZero()
         Answer("3", 1, {""})
         Dim results = Calculate()
