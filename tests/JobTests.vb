@@ -1,7 +1,3 @@
-Imports Microsoft.VisualBasic.PowerPacks
-Imports WindowsApplication1
-Imports Xunit
-
 ' The forms are the program's default instances, which belong to the thread that uses them and
 ' are shared by the tests on that thread: the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
