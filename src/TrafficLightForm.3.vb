@@ -59,12 +59,11 @@ Partial Public Class TrafficLightForm
             YellowRtBox.Show()
         End If
 
-        ' From here the boxes are read without Val, so their text goes through Visual Basic's
-        ' implicit conversion to the Duration variables' type rather than Val's leading-number
-        ' parse.
-        Duration5 = Form2.TextBox5.Text
-        Duration6 = Form2.TextBox6.Text
-        Duration7 = Form2.TextBox7.Text
+        ' The boxes from 5 on are read through Val as well, so an empty or non-numeric box counts
+        ' as 0 here too and the remaining scales are still scored.
+        Duration5 = Val(Form2.TextBox5.Text)
+        Duration6 = Val(Form2.TextBox6.Text)
+        Duration7 = Val(Form2.TextBox7.Text)
         EC = ((Duration5) / 3) + ((Duration6) / 3) + ((Duration7) / 3)
         ValueLabel3.Text = EC
 
@@ -80,7 +79,7 @@ Partial Public Class TrafficLightForm
             YellowEcBox.Show()
         End If
 
-        Duration8 = Form2.TextBox8.Text
+        Duration8 = Val(Form2.TextBox8.Text)
         EE = (((Duration8)))
         ValueLabel4.Text = EE
 
@@ -97,10 +96,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration9 = Form2.TextBox9.Text
-        Duration10 = Form2.TextBox10.Text
-        Duration11 = Form2.TextBox11.Text
-        Duration12 = Form2.TextBox12.Text
+        Duration9 = Val(Form2.TextBox9.Text)
+        Duration10 = Val(Form2.TextBox10.Text)
+        Duration11 = Val(Form2.TextBox11.Text)
+        Duration12 = Val(Form2.TextBox12.Text)
         ' A mean over four items moves in steps of 0.25. For example, 2, 2, 2, 3 gives 2.25, which
         ' is red, and 4, 4, 4, 3 gives 3.75, which is green.
         IT = ((Duration9) / 4) + ((Duration10) / 4) + ((Duration11) / 4) + ((Duration12) / 4)
@@ -122,9 +121,9 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration13 = Form2.TextBox13.Text
-        Duration14 = Form2.TextBox14.Text
-        Duration15 = Form2.TextBox15.Text
+        Duration13 = Val(Form2.TextBox13.Text)
+        Duration14 = Val(Form2.TextBox14.Text)
+        Duration15 = Val(Form2.TextBox15.Text)
         PD = ((Duration13) / 3) + ((Duration14) / 3) + ((Duration15) / 3)
         ValueLabel6.Text = PD
 
@@ -141,8 +140,8 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration16 = Form2.TextBox16.Text
-        Duration17 = Form2.TextBox17.Text
+        Duration16 = Val(Form2.TextBox16.Text)
+        Duration17 = Val(Form2.TextBox17.Text)
         ' A mean over two items moves in steps of 0.5. A score of 2.0 is red, 2.5 and 3.5 are
         ' yellow, and 4.0 is green.
         PR = ((Duration16) / 2) + ((Duration17) / 2)
@@ -161,9 +160,9 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration18 = Form2.TextBox18.Text
-        Duration19 = Form2.TextBox19.Text
-        Duration20 = Form2.TextBox20.Text
+        Duration18 = Val(Form2.TextBox18.Text)
+        Duration19 = Val(Form2.TextBox19.Text)
+        Duration20 = Val(Form2.TextBox20.Text)
         TP = ((Duration18) / 3) + ((Duration19) / 3) + ((Duration20) / 3)
         ValueLabel8.Text = TP
 
@@ -179,9 +178,9 @@ Partial Public Class TrafficLightForm
             YellowTP.Show()
         End If
 
-        Duration21 = Form2.TextBox21.Text
-        Duration22 = Form2.TextBox22.Text
-        Duration23 = Form2.TextBox23.Text
+        Duration21 = Val(Form2.TextBox21.Text)
+        Duration22 = Val(Form2.TextBox22.Text)
+        Duration23 = Val(Form2.TextBox23.Text)
         RC = ((Duration21) / 3) + ((Duration22) / 3) + ((Duration23) / 3)
         ValueLabel9.Text = RC
 
@@ -198,9 +197,9 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration24 = Form2.TextBox24.Text
-        Duration25 = Form2.TextBox25.Text
-        Duration26 = Form2.TextBox26.Text
+        Duration24 = Val(Form2.TextBox24.Text)
+        Duration25 = Val(Form2.TextBox25.Text)
+        Duration26 = Val(Form2.TextBox26.Text)
         CL = ((Duration24) / 3) + ((Duration25) / 3) + ((Duration26) / 3)
         ValueLabel10.Text = CL
 
@@ -218,9 +217,9 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration27 = Form2.TextBox27.Text
-        Duration28 = Form2.TextBox28.Text
-        Duration29 = Form2.TextBox29.Text
+        Duration27 = Val(Form2.TextBox27.Text)
+        Duration28 = Val(Form2.TextBox28.Text)
+        Duration29 = Val(Form2.TextBox29.Text)
         ASC = ((Duration27) / 3) + ((Duration28) / 3) + ((Duration29) / 3)
         ValueLabel11.Text = ASC
 
@@ -236,9 +235,9 @@ Partial Public Class TrafficLightForm
             YellowASC.Show()
         End If
 
-        Duration30 = Form2.TextBox30.Text
-        Duration31 = Form2.TextBox31.Text
-        Duration32 = Form2.TextBox32.Text
+        Duration30 = Val(Form2.TextBox30.Text)
+        Duration31 = Val(Form2.TextBox31.Text)
+        Duration32 = Val(Form2.TextBox32.Text)
         ASS = ((Duration30) / 3) + ((Duration31) / 3) + ((Duration32) / 3)
         ValueLabel12.Text = ASS
 
@@ -255,9 +254,9 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration33 = Form2.TextBox33.Text
-        Duration34 = Form2.TextBox34.Text
-        Duration35 = Form2.TextBox35.Text
+        Duration33 = Val(Form2.TextBox33.Text)
+        Duration34 = Val(Form2.TextBox34.Text)
+        Duration35 = Val(Form2.TextBox35.Text)
         CT = ((Duration33) / 3) + ((Duration34) / 3) + ((Duration35) / 3)
         ValueLabel13.Text = CT
 
@@ -274,10 +273,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration36 = Form2.TextBox36.Text
-        Duration37 = Form2.TextBox37.Text
-        Duration38 = Form2.TextBox38.Text
-        Duration39 = Form2.TextBox39.Text
+        Duration36 = Val(Form2.TextBox36.Text)
+        Duration37 = Val(Form2.TextBox37.Text)
+        Duration38 = Val(Form2.TextBox38.Text)
+        Duration39 = Val(Form2.TextBox39.Text)
         QL = ((Duration36) / 4) + ((Duration37) / 4) + ((Duration38) / 4) + ((Duration39) / 4)
         ValueLabel14.Text = QL
 
@@ -294,9 +293,9 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration40 = Form2.TextBox40.Text
-        Duration41 = Form2.TextBox41.Text
-        Duration42 = Form2.TextBox42.Text
+        Duration40 = Val(Form2.TextBox40.Text)
+        Duration41 = Val(Form2.TextBox41.Text)
+        Duration42 = Val(Form2.TextBox42.Text)
         CH = ((Duration40) / 3) + ((Duration41) / 3) + ((Duration42) / 3)
         ValueLabel15.Text = CH
 
@@ -314,9 +313,9 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration43 = Form2.TextBox43.Text
-        Duration44 = Form2.TextBox44.Text
-        Duration45 = Form2.TextBox45.Text
+        Duration43 = Val(Form2.TextBox43.Text)
+        Duration44 = Val(Form2.TextBox44.Text)
+        Duration45 = Val(Form2.TextBox45.Text)
         CV = ((Duration43) / 3) + ((Duration44) / 3) + ((Duration45) / 3)
         ValueLabel16.Text = CV
 
@@ -332,9 +331,9 @@ Partial Public Class TrafficLightForm
             YellowCV.Show()
         End If
 
-        Duration46 = Form2.TextBox46.Text
-        Duration47 = Form2.TextBox47.Text
-        Duration48 = Form2.TextBox48.Text
+        Duration46 = Val(Form2.TextBox46.Text)
+        Duration47 = Val(Form2.TextBox47.Text)
+        Duration48 = Val(Form2.TextBox48.Text)
         JR = ((Duration46) / 3) + ((Duration47) / 3) + ((Duration48) / 3)
         ValueLabel17.Text = JR
 
@@ -351,8 +350,8 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration49 = Form2.TextBox49.Text
-        Duration50 = Form2.TextBox50.Text
+        Duration49 = Val(Form2.TextBox49.Text)
+        Duration50 = Val(Form2.TextBox50.Text)
         AE = ((Duration49) / 2) + ((Duration50) / 2)
         ValueLabel18.Text = AE
 
@@ -368,9 +367,9 @@ Partial Public Class TrafficLightForm
             YellowAE.Show()
         End If
 
-        Duration51 = Form2.TextBox51.Text
-        Duration52 = Form2.TextBox52.Text
-        Duration53 = Form2.TextBox53.Text
+        Duration51 = Val(Form2.TextBox51.Text)
+        Duration52 = Val(Form2.TextBox52.Text)
+        Duration53 = Val(Form2.TextBox53.Text)
         ST = ((Duration51) / 3) + ((Duration52) / 3) + ((Duration53) / 3)
         ValueLabel19.Text = ST
 
@@ -386,8 +385,8 @@ Partial Public Class TrafficLightForm
             YellowST.Show()
         End If
 
-        Duration54 = Form2.TextBox54.Text
-        Duration55 = Form2.TextBox55.Text
+        Duration54 = Val(Form2.TextBox54.Text)
+        Duration55 = Val(Form2.TextBox55.Text)
         CLT = ((Duration54) / 2) + ((Duration55) / 2)
         ValueLabel20.Text = CLT
 
@@ -403,10 +402,10 @@ Partial Public Class TrafficLightForm
             YellowCLT.Show()
         End If
 
-        Duration56 = Form2.TextBox56.Text
-        Duration57 = Form2.TextBox57.Text
-        Duration58 = Form2.TextBox58.Text
-        Duration59 = Form2.TextBox59.Text
+        Duration56 = Val(Form2.TextBox56.Text)
+        Duration57 = Val(Form2.TextBox57.Text)
+        Duration58 = Val(Form2.TextBox58.Text)
+        Duration59 = Val(Form2.TextBox59.Text)
         SAT = ((Duration56) / 4) + ((Duration57) / 4) + ((Duration58) / 4) + ((Duration59) / 4)
         ValueLabel21.Text = SAT
 
@@ -422,7 +421,7 @@ Partial Public Class TrafficLightForm
             YellowSAT.Show()
         End If
 
-        Duration60 = Form2.TextBox60.Text
+        Duration60 = Val(Form2.TextBox60.Text)
         IL = ((Duration60))
         ValueLabel22.Text = IL
 
@@ -439,7 +438,7 @@ Partial Public Class TrafficLightForm
             YellowIL.Show()
         End If
 
-        Duration61 = Form2.TextBox61.Text
+        Duration61 = Val(Form2.TextBox61.Text)
         SG = ((Duration61))
         ValueLabel23.Text = SG
 
@@ -456,9 +455,9 @@ Partial Public Class TrafficLightForm
             YellowSG.Show()
         End If
 
-        Duration62 = Form2.TextBox62.Text
-        Duration63 = Form2.TextBox63.Text
-        Duration64 = Form2.TextBox64.Text
+        Duration62 = Val(Form2.TextBox62.Text)
+        Duration63 = Val(Form2.TextBox63.Text)
+        Duration64 = Val(Form2.TextBox64.Text)
         CTF = ((Duration62) / 3) + ((Duration63) / 3) + ((Duration64) / 3)
         ValueLabel24.Text = CTF
 
@@ -475,8 +474,8 @@ Partial Public Class TrafficLightForm
             YellowCTF.Show()
         End If
 
-        Duration65 = Form2.TextBox65.Text
-        Duration66 = Form2.TextBox66.Text
+        Duration65 = Val(Form2.TextBox65.Text)
+        Duration66 = Val(Form2.TextBox66.Text)
         PDO = ((Duration65) / 2) + ((Duration66) / 2)
         ValueLabel25.Text = PDO
 
@@ -492,8 +491,8 @@ Partial Public Class TrafficLightForm
             PdoYellowLight.Show()
         End If
 
-        Duration67 = Form2.TextBox67.Text
-        Duration68 = Form2.TextBox68.Text
+        Duration67 = Val(Form2.TextBox67.Text)
+        Duration68 = Val(Form2.TextBox68.Text)
         BUR = ((Duration67) / 2) + ((Duration68) / 2)
         ValueLabel26.Text = BUR
 
@@ -509,8 +508,8 @@ Partial Public Class TrafficLightForm
             BurYellowLight.Show()
         End If
 
-        Duration69 = Form2.TextBox69.Text
-        Duration70 = Form2.TextBox70.Text
+        Duration69 = Val(Form2.TextBox69.Text)
+        Duration70 = Val(Form2.TextBox70.Text)
         STR = ((Duration69) / 2) + ((Duration70) / 2)
         ValueLabel27.Text = STR
 
@@ -526,8 +525,8 @@ Partial Public Class TrafficLightForm
             y_STR.Show()
         End If
 
-        Duration71 = Form2.TextBox71.Text
-        Duration72 = Form2.TextBox72.Text
+        Duration71 = Val(Form2.TextBox71.Text)
+        Duration72 = Val(Form2.TextBox72.Text)
         SD = ((Duration71) / 2) + ((Duration72) / 2)
         ValueLabel28.Text = SD
 
@@ -543,10 +542,10 @@ Partial Public Class TrafficLightForm
             SdYellowLight.Show()
         End If
 
-        Duration73 = Form2.TextBox73.Text
-        Duration74 = Form2.TextBox74.Text
-        Duration75 = Form2.TextBox75.Text
-        Duration76 = Form2.TextBox76.Text
+        Duration73 = Val(Form2.TextBox73.Text)
+        Duration74 = Val(Form2.TextBox74.Text)
+        Duration75 = Val(Form2.TextBox75.Text)
+        Duration76 = Val(Form2.TextBox76.Text)
         CO = ((Duration73) / 4) + ((Duration74) / 4) + ((Duration75) / 4) + ((Duration76) / 4)
         ValueLabel29.Text = CO
 

@@ -104,12 +104,17 @@ Public Class JobTests
         AssertEveryScale(results, "5", True)
     End Sub
 
-    <Fact>
-    Public Sub EmptyFirstBoxCountsAsZero()
-        Answer("3", 1, {""})
+    ' An empty box counts as 0, in the first boxes and in those from 5 on, and every scale is scored.
+    <Theory>
+    <InlineData(1, 1)>
+    <InlineData(3, 5)>
+    Public Sub EmptyBoxCountsAsZero(scaleNumber As Integer, box As Integer)
+        Answer("3", box, {""})
         Dim results = Calculate()
-        Assert.Equal("2", results.ValueLabel1.Text)
-        Assert.True(results.GreenEqBox.Visible)
+        Dim scale = Scales(results)(scaleNumber - 1)
+        Assert.Equal("2", scale.Value.Text)
+        Assert.True(scale.Low.Visible)
+        Assert.Equal(29, results.ShapeContainer1.Shapes.Where(Function(light) light.Visible).Count())
     End Sub
 
     ' The band edges that the comments of Button1_Click give, on EQ (scale 1) and IT (scale 5).
