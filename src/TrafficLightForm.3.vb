@@ -15,14 +15,14 @@ Partial Public Class TrafficLightForm
 
         ' Val reads only a leading number, so an empty or non-numeric box counts as 0 and falls in
         ' the low band.
-        Duration1 = Val(Form2.TextBox1.Text)
-        Duration2 = Val(Form2.TextBox2.Text)
-        Duration3 = Val(Form2.TextBox3.Text)
+        Answer1 = Val(Form2.TextBox1.Text)
+        Answer2 = Val(Form2.TextBox2.Text)
+        Answer3 = Val(Form2.TextBox3.Text)
         ' Dividing each answer by the item count and then summing gives the mean. For example, 2,
         ' 3 and 4 give 3.0, which is yellow. Whole-number answers over three items can give 7/3 ≈
         ' 2.3333, which is not below 2.333 and so is yellow, or 11/3 ≈ 3.6667, which is above
         ' 3.664 and so is red.
-        EQ = (((Duration1) / 3) + ((Duration2) / 3) + ((Duration3) / 3))
+        EQ = (((Answer1) / 3) + ((Answer2) / 3) + ((Answer3) / 3))
         ValueLabel1.Text = EQ
 
         ' The bands are below 2.333, from 2.333 to 3.664 inclusive, and above 3.664. The three
@@ -41,10 +41,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration4 = Val(Form2.TextBox4.Text)
+        Answer4 = Val(Form2.TextBox4.Text)
         ' This is a single-item scale, so the score is the answer itself: 2 is green, 3 is yellow
         ' and 4 is red.
-        RT = (((Duration4)))
+        RT = (((Answer4)))
         ValueLabel2.Text = RT
 
         If RT < 2.333 Then
@@ -61,10 +61,10 @@ Partial Public Class TrafficLightForm
 
         ' The boxes from 5 on are read through Val as well, so an empty or non-numeric box counts
         ' as 0 here too and the remaining scales are still scored.
-        Duration5 = Val(Form2.TextBox5.Text)
-        Duration6 = Val(Form2.TextBox6.Text)
-        Duration7 = Val(Form2.TextBox7.Text)
-        EC = ((Duration5) / 3) + ((Duration6) / 3) + ((Duration7) / 3)
+        Answer5 = Val(Form2.TextBox5.Text)
+        Answer6 = Val(Form2.TextBox6.Text)
+        Answer7 = Val(Form2.TextBox7.Text)
+        EC = ((Answer5) / 3) + ((Answer6) / 3) + ((Answer7) / 3)
         ValueLabel3.Text = EC
 
         If EC < 2.333 Then
@@ -79,8 +79,8 @@ Partial Public Class TrafficLightForm
             YellowEcBox.Show()
         End If
 
-        Duration8 = Val(Form2.TextBox8.Text)
-        EE = (((Duration8)))
+        Answer8 = Val(Form2.TextBox8.Text)
+        EE = (((Answer8)))
         ValueLabel4.Text = EE
 
         If EE < 2.333 Then
@@ -96,13 +96,13 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration9 = Val(Form2.TextBox9.Text)
-        Duration10 = Val(Form2.TextBox10.Text)
-        Duration11 = Val(Form2.TextBox11.Text)
-        Duration12 = Val(Form2.TextBox12.Text)
+        Answer9 = Val(Form2.TextBox9.Text)
+        Answer10 = Val(Form2.TextBox10.Text)
+        Answer11 = Val(Form2.TextBox11.Text)
+        Answer12 = Val(Form2.TextBox12.Text)
         ' A mean over four items moves in steps of 0.25. For example, 2, 2, 2, 3 gives 2.25, which
         ' is red, and 4, 4, 4, 3 gives 3.75, which is green.
-        IT = ((Duration9) / 4) + ((Duration10) / 4) + ((Duration11) / 4) + ((Duration12) / 4)
+        IT = ((Answer9) / 4) + ((Answer10) / 4) + ((Answer11) / 4) + ((Answer12) / 4)
         ValueLabel5.Text = IT
 
         ' The colours run the other way for IT, PD, PR, TP, RC, ASC, ASS, CT, QL, CV, JR, AE, ST,
@@ -121,10 +121,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration13 = Val(Form2.TextBox13.Text)
-        Duration14 = Val(Form2.TextBox14.Text)
-        Duration15 = Val(Form2.TextBox15.Text)
-        PD = ((Duration13) / 3) + ((Duration14) / 3) + ((Duration15) / 3)
+        Answer13 = Val(Form2.TextBox13.Text)
+        Answer14 = Val(Form2.TextBox14.Text)
+        Answer15 = Val(Form2.TextBox15.Text)
+        PD = ((Answer13) / 3) + ((Answer14) / 3) + ((Answer15) / 3)
         ValueLabel6.Text = PD
 
         If PD < 2.333 Then
@@ -140,11 +140,11 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration16 = Val(Form2.TextBox16.Text)
-        Duration17 = Val(Form2.TextBox17.Text)
+        Answer16 = Val(Form2.TextBox16.Text)
+        Answer17 = Val(Form2.TextBox17.Text)
         ' A mean over two items moves in steps of 0.5. A score of 2.0 is red, 2.5 and 3.5 are
         ' yellow, and 4.0 is green.
-        PR = ((Duration16) / 2) + ((Duration17) / 2)
+        PR = ((Answer16) / 2) + ((Answer17) / 2)
         ValueLabel7.Text = PR
 
         If PR < 2.333 Then
@@ -160,10 +160,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration18 = Val(Form2.TextBox18.Text)
-        Duration19 = Val(Form2.TextBox19.Text)
-        Duration20 = Val(Form2.TextBox20.Text)
-        TP = ((Duration18) / 3) + ((Duration19) / 3) + ((Duration20) / 3)
+        Answer18 = Val(Form2.TextBox18.Text)
+        Answer19 = Val(Form2.TextBox19.Text)
+        Answer20 = Val(Form2.TextBox20.Text)
+        TP = ((Answer18) / 3) + ((Answer19) / 3) + ((Answer20) / 3)
         ValueLabel8.Text = TP
 
         If TP < 2.333 Then
@@ -178,10 +178,10 @@ Partial Public Class TrafficLightForm
             YellowTP.Show()
         End If
 
-        Duration21 = Val(Form2.TextBox21.Text)
-        Duration22 = Val(Form2.TextBox22.Text)
-        Duration23 = Val(Form2.TextBox23.Text)
-        RC = ((Duration21) / 3) + ((Duration22) / 3) + ((Duration23) / 3)
+        Answer21 = Val(Form2.TextBox21.Text)
+        Answer22 = Val(Form2.TextBox22.Text)
+        Answer23 = Val(Form2.TextBox23.Text)
+        RC = ((Answer21) / 3) + ((Answer22) / 3) + ((Answer23) / 3)
         ValueLabel9.Text = RC
 
         If RC < 2.333 Then
@@ -197,10 +197,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration24 = Val(Form2.TextBox24.Text)
-        Duration25 = Val(Form2.TextBox25.Text)
-        Duration26 = Val(Form2.TextBox26.Text)
-        CL = ((Duration24) / 3) + ((Duration25) / 3) + ((Duration26) / 3)
+        Answer24 = Val(Form2.TextBox24.Text)
+        Answer25 = Val(Form2.TextBox25.Text)
+        Answer26 = Val(Form2.TextBox26.Text)
+        CL = ((Answer24) / 3) + ((Answer25) / 3) + ((Answer26) / 3)
         ValueLabel10.Text = CL
 
         ' CL goes back to low meaning green, high meaning red.
@@ -217,10 +217,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration27 = Val(Form2.TextBox27.Text)
-        Duration28 = Val(Form2.TextBox28.Text)
-        Duration29 = Val(Form2.TextBox29.Text)
-        ASC = ((Duration27) / 3) + ((Duration28) / 3) + ((Duration29) / 3)
+        Answer27 = Val(Form2.TextBox27.Text)
+        Answer28 = Val(Form2.TextBox28.Text)
+        Answer29 = Val(Form2.TextBox29.Text)
+        ASC = ((Answer27) / 3) + ((Answer28) / 3) + ((Answer29) / 3)
         ValueLabel11.Text = ASC
 
         If ASC < 2.333 Then
@@ -235,10 +235,10 @@ Partial Public Class TrafficLightForm
             YellowASC.Show()
         End If
 
-        Duration30 = Val(Form2.TextBox30.Text)
-        Duration31 = Val(Form2.TextBox31.Text)
-        Duration32 = Val(Form2.TextBox32.Text)
-        ASS = ((Duration30) / 3) + ((Duration31) / 3) + ((Duration32) / 3)
+        Answer30 = Val(Form2.TextBox30.Text)
+        Answer31 = Val(Form2.TextBox31.Text)
+        Answer32 = Val(Form2.TextBox32.Text)
+        ASS = ((Answer30) / 3) + ((Answer31) / 3) + ((Answer32) / 3)
         ValueLabel12.Text = ASS
 
         If ASS < 2.333 Then
@@ -254,10 +254,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration33 = Val(Form2.TextBox33.Text)
-        Duration34 = Val(Form2.TextBox34.Text)
-        Duration35 = Val(Form2.TextBox35.Text)
-        CT = ((Duration33) / 3) + ((Duration34) / 3) + ((Duration35) / 3)
+        Answer33 = Val(Form2.TextBox33.Text)
+        Answer34 = Val(Form2.TextBox34.Text)
+        Answer35 = Val(Form2.TextBox35.Text)
+        CT = ((Answer33) / 3) + ((Answer34) / 3) + ((Answer35) / 3)
         ValueLabel13.Text = CT
 
         If CT < 2.333 Then
@@ -273,11 +273,11 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration36 = Val(Form2.TextBox36.Text)
-        Duration37 = Val(Form2.TextBox37.Text)
-        Duration38 = Val(Form2.TextBox38.Text)
-        Duration39 = Val(Form2.TextBox39.Text)
-        QL = ((Duration36) / 4) + ((Duration37) / 4) + ((Duration38) / 4) + ((Duration39) / 4)
+        Answer36 = Val(Form2.TextBox36.Text)
+        Answer37 = Val(Form2.TextBox37.Text)
+        Answer38 = Val(Form2.TextBox38.Text)
+        Answer39 = Val(Form2.TextBox39.Text)
+        QL = ((Answer36) / 4) + ((Answer37) / 4) + ((Answer38) / 4) + ((Answer39) / 4)
         ValueLabel14.Text = QL
 
         If QL < 2.333 Then
@@ -293,10 +293,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration40 = Val(Form2.TextBox40.Text)
-        Duration41 = Val(Form2.TextBox41.Text)
-        Duration42 = Val(Form2.TextBox42.Text)
-        CH = ((Duration40) / 3) + ((Duration41) / 3) + ((Duration42) / 3)
+        Answer40 = Val(Form2.TextBox40.Text)
+        Answer41 = Val(Form2.TextBox41.Text)
+        Answer42 = Val(Form2.TextBox42.Text)
+        CH = ((Answer40) / 3) + ((Answer41) / 3) + ((Answer42) / 3)
         ValueLabel15.Text = CH
 
         ' CH also treats a low score as green.
@@ -313,10 +313,10 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration43 = Val(Form2.TextBox43.Text)
-        Duration44 = Val(Form2.TextBox44.Text)
-        Duration45 = Val(Form2.TextBox45.Text)
-        CV = ((Duration43) / 3) + ((Duration44) / 3) + ((Duration45) / 3)
+        Answer43 = Val(Form2.TextBox43.Text)
+        Answer44 = Val(Form2.TextBox44.Text)
+        Answer45 = Val(Form2.TextBox45.Text)
+        CV = ((Answer43) / 3) + ((Answer44) / 3) + ((Answer45) / 3)
         ValueLabel16.Text = CV
 
         If CV < 2.333 Then
@@ -331,10 +331,10 @@ Partial Public Class TrafficLightForm
             YellowCV.Show()
         End If
 
-        Duration46 = Val(Form2.TextBox46.Text)
-        Duration47 = Val(Form2.TextBox47.Text)
-        Duration48 = Val(Form2.TextBox48.Text)
-        JR = ((Duration46) / 3) + ((Duration47) / 3) + ((Duration48) / 3)
+        Answer46 = Val(Form2.TextBox46.Text)
+        Answer47 = Val(Form2.TextBox47.Text)
+        Answer48 = Val(Form2.TextBox48.Text)
+        JR = ((Answer46) / 3) + ((Answer47) / 3) + ((Answer48) / 3)
         ValueLabel17.Text = JR
 
         If JR < 2.333 Then
@@ -350,9 +350,9 @@ Partial Public Class TrafficLightForm
         End If
 
 
-        Duration49 = Val(Form2.TextBox49.Text)
-        Duration50 = Val(Form2.TextBox50.Text)
-        AE = ((Duration49) / 2) + ((Duration50) / 2)
+        Answer49 = Val(Form2.TextBox49.Text)
+        Answer50 = Val(Form2.TextBox50.Text)
+        AE = ((Answer49) / 2) + ((Answer50) / 2)
         ValueLabel18.Text = AE
 
         If AE < 2.333 Then
@@ -367,10 +367,10 @@ Partial Public Class TrafficLightForm
             YellowAE.Show()
         End If
 
-        Duration51 = Val(Form2.TextBox51.Text)
-        Duration52 = Val(Form2.TextBox52.Text)
-        Duration53 = Val(Form2.TextBox53.Text)
-        ST = ((Duration51) / 3) + ((Duration52) / 3) + ((Duration53) / 3)
+        Answer51 = Val(Form2.TextBox51.Text)
+        Answer52 = Val(Form2.TextBox52.Text)
+        Answer53 = Val(Form2.TextBox53.Text)
+        ST = ((Answer51) / 3) + ((Answer52) / 3) + ((Answer53) / 3)
         ValueLabel19.Text = ST
 
         If ST < 2.333 Then
@@ -385,9 +385,9 @@ Partial Public Class TrafficLightForm
             YellowST.Show()
         End If
 
-        Duration54 = Val(Form2.TextBox54.Text)
-        Duration55 = Val(Form2.TextBox55.Text)
-        CLT = ((Duration54) / 2) + ((Duration55) / 2)
+        Answer54 = Val(Form2.TextBox54.Text)
+        Answer55 = Val(Form2.TextBox55.Text)
+        CLT = ((Answer54) / 2) + ((Answer55) / 2)
         ValueLabel20.Text = CLT
 
         If CLT < 2.333 Then
@@ -402,11 +402,11 @@ Partial Public Class TrafficLightForm
             YellowCLT.Show()
         End If
 
-        Duration56 = Val(Form2.TextBox56.Text)
-        Duration57 = Val(Form2.TextBox57.Text)
-        Duration58 = Val(Form2.TextBox58.Text)
-        Duration59 = Val(Form2.TextBox59.Text)
-        SAT = ((Duration56) / 4) + ((Duration57) / 4) + ((Duration58) / 4) + ((Duration59) / 4)
+        Answer56 = Val(Form2.TextBox56.Text)
+        Answer57 = Val(Form2.TextBox57.Text)
+        Answer58 = Val(Form2.TextBox58.Text)
+        Answer59 = Val(Form2.TextBox59.Text)
+        SAT = ((Answer56) / 4) + ((Answer57) / 4) + ((Answer58) / 4) + ((Answer59) / 4)
         ValueLabel21.Text = SAT
 
         If SAT < 2.333 Then
@@ -421,8 +421,8 @@ Partial Public Class TrafficLightForm
             YellowSAT.Show()
         End If
 
-        Duration60 = Val(Form2.TextBox60.Text)
-        IL = ((Duration60))
+        Answer60 = Val(Form2.TextBox60.Text)
+        IL = ((Answer60))
         ValueLabel22.Text = IL
 
         ' IL is a single item where a low score is green.
@@ -438,8 +438,8 @@ Partial Public Class TrafficLightForm
             YellowIL.Show()
         End If
 
-        Duration61 = Val(Form2.TextBox61.Text)
-        SG = ((Duration61))
+        Answer61 = Val(Form2.TextBox61.Text)
+        SG = ((Answer61))
         ValueLabel23.Text = SG
 
         ' SG is a single item where a low score is red.
@@ -455,10 +455,10 @@ Partial Public Class TrafficLightForm
             YellowSG.Show()
         End If
 
-        Duration62 = Val(Form2.TextBox62.Text)
-        Duration63 = Val(Form2.TextBox63.Text)
-        Duration64 = Val(Form2.TextBox64.Text)
-        CTF = ((Duration62) / 3) + ((Duration63) / 3) + ((Duration64) / 3)
+        Answer62 = Val(Form2.TextBox62.Text)
+        Answer63 = Val(Form2.TextBox63.Text)
+        Answer64 = Val(Form2.TextBox64.Text)
+        CTF = ((Answer62) / 3) + ((Answer63) / 3) + ((Answer64) / 3)
         ValueLabel24.Text = CTF
 
         ' From CTF to CO, every scale treats a low score as green and a high score as red.
@@ -474,9 +474,9 @@ Partial Public Class TrafficLightForm
             YellowCTF.Show()
         End If
 
-        Duration65 = Val(Form2.TextBox65.Text)
-        Duration66 = Val(Form2.TextBox66.Text)
-        PDO = ((Duration65) / 2) + ((Duration66) / 2)
+        Answer65 = Val(Form2.TextBox65.Text)
+        Answer66 = Val(Form2.TextBox66.Text)
+        PDO = ((Answer65) / 2) + ((Answer66) / 2)
         ValueLabel25.Text = PDO
 
         If PDO < 2.333 Then
@@ -491,9 +491,9 @@ Partial Public Class TrafficLightForm
             PdoYellowLight.Show()
         End If
 
-        Duration67 = Val(Form2.TextBox67.Text)
-        Duration68 = Val(Form2.TextBox68.Text)
-        BUR = ((Duration67) / 2) + ((Duration68) / 2)
+        Answer67 = Val(Form2.TextBox67.Text)
+        Answer68 = Val(Form2.TextBox68.Text)
+        BUR = ((Answer67) / 2) + ((Answer68) / 2)
         ValueLabel26.Text = BUR
 
         If BUR < 2.333 Then
@@ -508,9 +508,9 @@ Partial Public Class TrafficLightForm
             BurYellowLight.Show()
         End If
 
-        Duration69 = Val(Form2.TextBox69.Text)
-        Duration70 = Val(Form2.TextBox70.Text)
-        STR = ((Duration69) / 2) + ((Duration70) / 2)
+        Answer69 = Val(Form2.TextBox69.Text)
+        Answer70 = Val(Form2.TextBox70.Text)
+        STR = ((Answer69) / 2) + ((Answer70) / 2)
         ValueLabel27.Text = STR
 
         If STR < 2.333 Then
@@ -525,9 +525,9 @@ Partial Public Class TrafficLightForm
             y_STR.Show()
         End If
 
-        Duration71 = Val(Form2.TextBox71.Text)
-        Duration72 = Val(Form2.TextBox72.Text)
-        SD = ((Duration71) / 2) + ((Duration72) / 2)
+        Answer71 = Val(Form2.TextBox71.Text)
+        Answer72 = Val(Form2.TextBox72.Text)
+        SD = ((Answer71) / 2) + ((Answer72) / 2)
         ValueLabel28.Text = SD
 
         If SD < 2.333 Then
@@ -542,11 +542,11 @@ Partial Public Class TrafficLightForm
             SdYellowLight.Show()
         End If
 
-        Duration73 = Val(Form2.TextBox73.Text)
-        Duration74 = Val(Form2.TextBox74.Text)
-        Duration75 = Val(Form2.TextBox75.Text)
-        Duration76 = Val(Form2.TextBox76.Text)
-        CO = ((Duration73) / 4) + ((Duration74) / 4) + ((Duration75) / 4) + ((Duration76) / 4)
+        Answer73 = Val(Form2.TextBox73.Text)
+        Answer74 = Val(Form2.TextBox74.Text)
+        Answer75 = Val(Form2.TextBox75.Text)
+        Answer76 = Val(Form2.TextBox76.Text)
+        CO = ((Answer73) / 4) + ((Answer74) / 4) + ((Answer75) / 4) + ((Answer76) / 4)
         ValueLabel29.Text = CO
 
         If CO < 2.333 Then

@@ -46,15 +46,15 @@ Partial Public Class TrafficLightForm
 
     ''' <summary>
     ''' Dim at class level declares Private fields. In a comma list only the last name carries
-    ''' As Single, yet every name takes that type, so all 76 Duration fields are 32-bit Single
+    ''' As Single, yet every name takes that type, so all 76 Answer fields are 32-bit Single
     ''' with about seven significant digits. Each starts at 0 until assigned, so a zero here can
     ''' mean either a real zero or a value never set. Each form instance holds its own copy.
     ''' </summary>
-    Dim Duration1, Duration2, Duration3, Duration4, Duration5, Duration6, Duration7, Duration8, Duration9, Duration10, Duration11, Duration12, Duration13, Duration14, Duration15, Duration16, Duration17, Duration18, Duration19, Duration20, Duration21, Duration22, Duration23, Duration24, Duration25, Duration26, Duration27, Duration28, Duration29, Duration30, Duration31, Duration32, Duration33, Duration34, Duration35, Duration36, Duration37, Duration38, Duration39, Duration40, Duration41, Duration42, Duration43, Duration44, Duration45, Duration46, Duration47, Duration48, Duration49, Duration50, Duration51, Duration52, Duration53, Duration54, Duration55, Duration56, Duration57, Duration58, Duration59, Duration60, Duration61, Duration62, Duration63, Duration64, Duration65, Duration66, Duration67, Duration68, Duration69, Duration70, Duration71, Duration72, Duration73, Duration74, Duration75, Duration76 As Single
+    Dim Answer1, Answer2, Answer3, Answer4, Answer5, Answer6, Answer7, Answer8, Answer9, Answer10, Answer11, Answer12, Answer13, Answer14, Answer15, Answer16, Answer17, Answer18, Answer19, Answer20, Answer21, Answer22, Answer23, Answer24, Answer25, Answer26, Answer27, Answer28, Answer29, Answer30, Answer31, Answer32, Answer33, Answer34, Answer35, Answer36, Answer37, Answer38, Answer39, Answer40, Answer41, Answer42, Answer43, Answer44, Answer45, Answer46, Answer47, Answer48, Answer49, Answer50, Answer51, Answer52, Answer53, Answer54, Answer55, Answer56, Answer57, Answer58, Answer59, Answer60, Answer61, Answer62, Answer63, Answer64, Answer65, Answer66, Answer67, Answer68, Answer69, Answer70, Answer71, Answer72, Answer73, Answer74, Answer75, Answer76 As Single
     ''' <summary>
     ''' These 29 Single fields match the 29 ValueLabel fields and the 29 light groups in count.
     ''' Their names are the same abbreviations used in the light field names, such as EQ with
-    ''' GreenEqBox. Like the Duration fields they read 0 until assigned. Renaming one means
+    ''' GreenEqBox. Like the Answer fields they read 0 until assigned. Renaming one means
     ''' updating its ValueLabel and light trio by hand, because nothing in the code ties them
     ''' together.
     ''' </summary>
