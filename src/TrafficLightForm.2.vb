@@ -4,7 +4,7 @@ Partial Public Class TrafficLightForm
     ''' <summary>
     ''' The Handles clause, not the method name, ties this to the form's Load event.
     ''' </summary>
-    Private Sub Form3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub TrafficLightForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -12,7 +12,7 @@ Partial Public Class TrafficLightForm
     ''' Handles binds this to the EQ value label's Click event, so ValueLabel1 must stay a
     ''' WithEvents field of this class or the Handles clause no longer compiles.
     ''' </summary>
-    Private Sub Label1_EQ_Click(sender As System.Object, e As System.EventArgs) Handles ValueLabel1.Click
+    Private Sub ValueLabel1_Click(sender As System.Object, e As System.EventArgs) Handles ValueLabel1.Click
 
     End Sub
 End Class

@@ -588,7 +588,7 @@ Partial Public Class TrafficLightForm
 
     End Sub
 
-    Private Sub L9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValueLabel9.Click
+    Private Sub ValueLabel9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValueLabel9.Click
 
     End Sub
 
@@ -600,7 +600,7 @@ Partial Public Class TrafficLightForm
     ''' One empty handler is shared by all 29 yellow lights, so clicking a yellow light does
     ''' nothing.
     ''' </summary>
-    Private Sub RectangleShape3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YellowEqBox.Click, YellowRtBox.Click, YellowEcBox.Click, YellowEeBox.Click, YellowIT.Click, YellowPD.Click, YellowPR.Click, YellowTP.Click, YellowRC.Click, YellowCL.Click, YellowASC.Click, YellowASS.Click, YellowCT.Click, YellowQL.Click, YellowCH.Click, YellowCV.Click, YellowJR.Click, YellowAE.Click, YellowST.Click, YellowCLT.Click, YellowSAT.Click, YellowSG.Click, YellowIL.Click, YellowCTF.Click, PdoYellowLight.Click, BurYellowLight.Click, y_STR.Click, CoYellowLight.Click, SdYellowLight.Click
+    Private Sub YellowLight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YellowEqBox.Click, YellowRtBox.Click, YellowEcBox.Click, YellowEeBox.Click, YellowIT.Click, YellowPD.Click, YellowPR.Click, YellowTP.Click, YellowRC.Click, YellowCL.Click, YellowASC.Click, YellowASS.Click, YellowCT.Click, YellowQL.Click, YellowCH.Click, YellowCV.Click, YellowJR.Click, YellowAE.Click, YellowST.Click, YellowCLT.Click, YellowSAT.Click, YellowSG.Click, YellowIL.Click, YellowCTF.Click, PdoYellowLight.Click, BurYellowLight.Click, y_STR.Click, CoYellowLight.Click, SdYellowLight.Click
 
     End Sub
 
@@ -611,7 +611,7 @@ Partial Public Class TrafficLightForm
 
     End Sub
 
-    Private Sub L13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValueLabel13.Click
+    Private Sub ValueLabel13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValueLabel13.Click
 
     End Sub
 
