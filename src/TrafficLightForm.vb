@@ -27,7 +27,8 @@ Partial Public Class TrafficLightForm
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' These two pair with GreenPDO above, using the Pdo prefix and Light suffix instead.
+    ''' These two pair with GreenPDO in TrafficLightForm.Lights.Designer.vb, using the Pdo prefix and
+    ''' Light suffix instead.
     ''' </summary>
     Friend WithEvents PdoYellowLight As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents PdoRedLight As Microsoft.VisualBasic.PowerPacks.RectangleShape
